@@ -11,7 +11,7 @@ Public Class Indices
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
-        Me.BackgroundImage = Image.FromFile(Application.StartupPath + "\recursos\FondoCIECtr.jpg")
+        Me.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "recursos", "FondoCIECtr.jpg"))
 
     End Sub
 

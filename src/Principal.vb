@@ -18,10 +18,10 @@ Public Class Principal
 
     Public Sub New(ByVal Año As String)
         Me.InitializeComponent()
-        Me.BackgroundImage = Image.FromFile(Application.StartupPath & "\recursos\FondoGALTEDOR.jpg")
+        Me.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "recursos", "FondoGALTEDOR.jpg"))
 
 
-        Dim di As New IO.DriveInfo(Environment.SystemDirectory)
+        Dim di As New IO.DriveInfo(Environment.SystemDirectory & IO.Path.DirectorySeparatorChar)
         _Año = Año
         '//BC3
         _RutaOrigenBC3 = Application.StartupPath & "\recursos\"
