@@ -70,7 +70,8 @@ Public Class InstalarHTML
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        Me.DialogResult = DialogResult.OK
+        ' After an error the cancel path has already set Cancel, which stays.
+        If Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class
