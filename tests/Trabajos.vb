@@ -13,7 +13,7 @@ Public Class Trabajos
         Return Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
     End Function
 
-    ''' <summary>Shows the form modally, closes every other window that opens meanwhile and returns the first of them.</summary>
+    ''' <summary>Runs the action, closes every window besides Ventana that opens meanwhile and returns the first of them.</summary>
     Private Function PrimeraVentanaQueAbre(ByVal Ventana As Form, ByVal Accion As Action) As Form
         Dim Abierta As Form = Nothing
         Dim Reloj As New Timer With {.Interval = 100}
