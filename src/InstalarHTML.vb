@@ -44,12 +44,14 @@ Public Class InstalarHTML
             Dim opts As New TransferOptions(True, True, True, "*.*", FileExistsResolveAction.Overwrite, SymlinksResolveAction.Leave, True)
             Zip1.Password = "ZIP_PASSWORD_PLACEHOLDER"
             Zip1.ExtractAll(_RutaDestino, opts)
-            Zip1.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             ' On any error this runs the cancel path, which deletes the whole destination folder.
             Button1_Click(Nothing, Nothing)
+        Finally
+            Zip1.Close()
         End Try
+        e.Cancel = BackgroundWorker1.CancellationPending
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
@@ -60,6 +62,10 @@ Public Class InstalarHTML
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Zip1.Cancel()
         BackgroundWorker1.CancelAsync()
+        ' Clicked in the window, wait until the extraction stops before its folder is deleted.
+        Do While BackgroundWorker1.IsBusy AndAlso Not Me.InvokeRequired
+            Application.DoEvents()
+        Loop
         If Directory.Exists(_RutaDestino) Then
             ' This is a recursive delete, so anything already in the destination folder is removed
             ' as well.
@@ -70,8 +76,8 @@ Public Class InstalarHTML
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ' After an error the cancel path has already set Cancel, which stays.
-        If Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.OK
+        ' After an error or a cancel the work ends cancelled, and the cancel path sets Cancel.
+        If Not e.Cancelled Then Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class

@@ -82,7 +82,7 @@ Namespace ComponentSoft.Compression
         End Sub
 
         Public Sub Close()
-            _archivo.Close()
+            If _archivo IsNot Nothing Then _archivo.Close()
             _cancelado = False
         End Sub
     End Class

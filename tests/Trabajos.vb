@@ -75,6 +75,22 @@ Public Class Trabajos
     End Sub
 
     <Test>
+    Public Sub UnZipQueNoSeExtraeNoDaLaInstalacionPorBuenaYBorraElDestino()
+        Dim Origen As String = CarpetaTemporal()
+        Dim Destino As String = CarpetaTemporal()
+        Directory.CreateDirectory(Destino)
+        Directory.CreateDirectory(Origen)
+        File.WriteAllText(Origen & "roto.zip", "no es un zip")
+        Dim Resultado As DialogResult
+        Using Ventana As New InstalarHTML("roto.zip", "Web Pages\GALTEDOR-I_2014.html", Origen, Destino)
+            Assert.That(PrimeraVentanaQueAbre(Ventana, Sub() Resultado = Ventana.ShowDialog()), [Is].Not.Null, "el mensaje del error")
+        End Using
+        Directory.Delete(Origen, True)
+        Assert.That(Resultado, [Is].EqualTo(DialogResult.Cancel))
+        Assert.That(Directory.Exists(Destino), [Is].False)
+    End Sub
+
+    <Test>
     Public Sub PrincipalAbreLaBaseInstaladaEnElNavegador()
         Dim Datos As String = Path.Combine(Application.StartupPath, "datos")
         Directory.CreateDirectory(Path.Combine(Datos, "Web Pages"))
