@@ -60,6 +60,7 @@ Public Class Principal
                 'abrir la base HTML
                 Dim Browser As New Browser(_RutaDestinoHTML & _NombreDestinoHTML)
                 Browser.ShowDialog()
+                Browser.Dispose()
             Else
                 'preguntar instalar
                 If MsgBox("Está accediendo a la base de datos en HTML por primera vez, la instalación tardará unos minutos, ¿Desea continuar?", MsgBoxStyle.YesNo, "Atención") = MsgBoxResult.Yes Then
@@ -70,7 +71,9 @@ Public Class Principal
                         'abrir la base HTML
                         Dim Browser As New Browser(_RutaDestinoHTML & _NombreDestinoHTML)
                         Browser.ShowDialog()
+                        Browser.Dispose()
                     End If
+                    InstalarHTML.Dispose()
                 Else
 
                     'no instalar
@@ -91,16 +94,21 @@ Public Class Principal
         If MsgBox("Desinstalación, ¿Desea continuar?", MsgBoxStyle.YesNo, "Atención") = MsgBoxResult.Yes Then
 
             Me.Cursor = Cursors.WaitCursor
-            If IO.Directory.Exists(_RutaDestinoHTML) Then
-                IO.Directory.Delete(_RutaDestinoHTML, True)
-            End If
+            Try
+                If IO.Directory.Exists(_RutaDestinoHTML) Then
+                    IO.Directory.Delete(_RutaDestinoHTML, True)
+                End If
 
-            Dim Registro As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-            If IO.File.Exists(Registro & "\Galtedor HTML.lnk") Then
-                IO.File.Delete(Registro & "\Galtedor HTML.lnk")
-            End If
-            Me.Cursor = Cursors.Default
-            MsgBox("Operación terminada", , "Desinstalación")
+                Dim Registro As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+                If IO.File.Exists(Registro & "\Galtedor HTML.lnk") Then
+                    IO.File.Delete(Registro & "\Galtedor HTML.lnk")
+                End If
+                Me.Cursor = Cursors.Default
+                MsgBox("Operación terminada", , "Desinstalación")
+            Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                MsgBox(ex.Message)
+            End Try
         End If
 
 
@@ -108,6 +116,7 @@ Public Class Principal
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim DSgf As New Indices
         DSgf.ShowDialog()
+        DSgf.Dispose()
     End Sub
 #End Region
 End Class
