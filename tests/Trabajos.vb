@@ -67,9 +67,6 @@ Public Class Trabajos
         Using Ventana As New InstalarHTML("GaltedorHTML-I.zip", "Web Pages\GALTEDOR-I_2014.html", Recursos, Destino)
             AddHandler Ventana.Shown, Sub() Ventana.Button1.PerformClick()
             Assert.That(Ventana.ShowDialog(), [Is].EqualTo(DialogResult.Cancel))
-            While Ventana.BackgroundWorker1.IsBusy
-                Application.DoEvents()
-            End While
         End Using
         Assert.That(Directory.Exists(Destino), [Is].False)
     End Sub
