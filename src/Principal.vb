@@ -99,9 +99,9 @@ Public Class Principal
                     IO.Directory.Delete(_RutaDestinoHTML, True)
                 End If
 
-                Dim Registro As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-                If IO.File.Exists(Registro & "\Galtedor HTML.lnk") Then
-                    IO.File.Delete(Registro & "\Galtedor HTML.lnk")
+                Dim Escritorio As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+                If IO.File.Exists(Escritorio & "\Galtedor HTML.lnk") Then
+                    IO.File.Delete(Escritorio & "\Galtedor HTML.lnk")
                 End If
                 Me.Cursor = Cursors.Default
                 MsgBox("Operación terminada", , "Desinstalación")
@@ -114,9 +114,9 @@ Public Class Principal
 
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim DSgf As New Indices
-        DSgf.ShowDialog()
-        DSgf.Dispose()
+        Dim Indices As New Indices
+        Indices.ShowDialog()
+        Indices.Dispose()
     End Sub
 #End Region
 End Class
