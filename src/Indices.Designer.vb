@@ -23,10 +23,10 @@ Partial Class Indices
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.ButtonSalir = New System.Windows.Forms.Button()
-        Me.ButtonMAteriales = New System.Windows.Forms.Button()
+        Me.ButtonMateriales = New System.Windows.Forms.Button()
         Me.ButtonMaquinaria = New System.Windows.Forms.Button()
-        Me.ButtonAuxiliares = New System.Windows.Forms.Button()
         Me.ButtonDescompuestos = New System.Windows.Forms.Button()
+        Me.ButtonUnitarios = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -45,19 +45,19 @@ Partial Class Indices
         Me.ButtonSalir.Text = "Volver"
         Me.ButtonSalir.UseVisualStyleBackColor = False
         '
-        'ButtonMAteriales
+        'ButtonMateriales
         '
-        Me.ButtonMAteriales.BackColor = System.Drawing.Color.LightGray
-        Me.ButtonMAteriales.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray
-        Me.ButtonMAteriales.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Silver
-        Me.ButtonMAteriales.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonMAteriales.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonMAteriales.Location = New System.Drawing.Point(24, 448)
-        Me.ButtonMAteriales.Name = "ButtonMAteriales"
-        Me.ButtonMAteriales.Size = New System.Drawing.Size(249, 32)
-        Me.ButtonMAteriales.TabIndex = 2
-        Me.ButtonMAteriales.Text = "MATERIALES"
-        Me.ButtonMAteriales.UseVisualStyleBackColor = False
+        Me.ButtonMateriales.BackColor = System.Drawing.Color.LightGray
+        Me.ButtonMateriales.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray
+        Me.ButtonMateriales.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Silver
+        Me.ButtonMateriales.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonMateriales.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonMateriales.Location = New System.Drawing.Point(24, 448)
+        Me.ButtonMateriales.Name = "ButtonMateriales"
+        Me.ButtonMateriales.Size = New System.Drawing.Size(249, 32)
+        Me.ButtonMateriales.TabIndex = 2
+        Me.ButtonMateriales.Text = "MATERIALES"
+        Me.ButtonMateriales.UseVisualStyleBackColor = False
         '
         'ButtonMaquinaria
         '
@@ -74,20 +74,6 @@ Partial Class Indices
         Me.ButtonMaquinaria.UseVisualStyleBackColor = False
         Me.ButtonMaquinaria.Visible = False
         '
-        'ButtonAuxiliares
-        '
-        Me.ButtonAuxiliares.BackColor = System.Drawing.Color.LightGray
-        Me.ButtonAuxiliares.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray
-        Me.ButtonAuxiliares.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Silver
-        Me.ButtonAuxiliares.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonAuxiliares.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonAuxiliares.Location = New System.Drawing.Point(279, 448)
-        Me.ButtonAuxiliares.Name = "ButtonAuxiliares"
-        Me.ButtonAuxiliares.Size = New System.Drawing.Size(249, 32)
-        Me.ButtonAuxiliares.TabIndex = 4
-        Me.ButtonAuxiliares.Text = "PRECIOS DESCOMPUESTOS"
-        Me.ButtonAuxiliares.UseVisualStyleBackColor = False
-        '
         'ButtonDescompuestos
         '
         Me.ButtonDescompuestos.BackColor = System.Drawing.Color.LightGray
@@ -95,13 +81,27 @@ Partial Class Indices
         Me.ButtonDescompuestos.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Silver
         Me.ButtonDescompuestos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButtonDescompuestos.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonDescompuestos.Location = New System.Drawing.Point(24, 410)
+        Me.ButtonDescompuestos.Location = New System.Drawing.Point(279, 448)
         Me.ButtonDescompuestos.Name = "ButtonDescompuestos"
         Me.ButtonDescompuestos.Size = New System.Drawing.Size(249, 32)
-        Me.ButtonDescompuestos.TabIndex = 5
-        Me.ButtonDescompuestos.Text = "PRECIOS UNITARIOS"
+        Me.ButtonDescompuestos.TabIndex = 4
+        Me.ButtonDescompuestos.Text = "PRECIOS DESCOMPUESTOS"
         Me.ButtonDescompuestos.UseVisualStyleBackColor = False
-        Me.ButtonDescompuestos.Visible = False
+        '
+        'ButtonUnitarios
+        '
+        Me.ButtonUnitarios.BackColor = System.Drawing.Color.LightGray
+        Me.ButtonUnitarios.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray
+        Me.ButtonUnitarios.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Silver
+        Me.ButtonUnitarios.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonUnitarios.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonUnitarios.Location = New System.Drawing.Point(24, 410)
+        Me.ButtonUnitarios.Name = "ButtonUnitarios"
+        Me.ButtonUnitarios.Size = New System.Drawing.Size(249, 32)
+        Me.ButtonUnitarios.TabIndex = 5
+        Me.ButtonUnitarios.Text = "PRECIOS UNITARIOS"
+        Me.ButtonUnitarios.UseVisualStyleBackColor = False
+        Me.ButtonUnitarios.Visible = False
         '
         'Button1
         '
@@ -142,10 +142,10 @@ Partial Class Indices
         Me.ControlBox = False
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ButtonUnitarios)
         Me.Controls.Add(Me.ButtonDescompuestos)
-        Me.Controls.Add(Me.ButtonAuxiliares)
         Me.Controls.Add(Me.ButtonMaquinaria)
-        Me.Controls.Add(Me.ButtonMAteriales)
+        Me.Controls.Add(Me.ButtonMateriales)
         Me.Controls.Add(Me.ButtonSalir)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Indices"
@@ -154,10 +154,10 @@ Partial Class Indices
 
     End Sub
     Friend WithEvents ButtonSalir As System.Windows.Forms.Button
-    Friend WithEvents ButtonMAteriales As System.Windows.Forms.Button
+    Friend WithEvents ButtonMateriales As System.Windows.Forms.Button
     Friend WithEvents ButtonMaquinaria As System.Windows.Forms.Button
-    Friend WithEvents ButtonAuxiliares As System.Windows.Forms.Button
     Friend WithEvents ButtonDescompuestos As System.Windows.Forms.Button
+    Friend WithEvents ButtonUnitarios As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
 End Class

@@ -1,7 +1,6 @@
 ''' <summary>
 ''' Index screen. Only the materials and cost-breakdown buttons start visible; the other four are
-''' hidden in the designer. Button captions do not match their names, so check the PDF path before
-''' editing.
+''' hidden in the designer.
 ''' </summary>
 Public Class Indices
 
@@ -19,7 +18,7 @@ Public Class Indices
         Me.Close()
     End Sub
 
-    Private Sub ButtonMAteriales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMAteriales.Click
+    Private Sub ButtonMateriales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMateriales.Click
         ' Opens the PDF with the program the system associates with .pdf files.
         Process.Start(Application.StartupPath + "\recursos\INDICE_Materiales_GALTEDOR.pdf")
     End Sub
@@ -28,11 +27,11 @@ Public Class Indices
         Process.Start(Application.StartupPath + "\recursos\INDICE_Maquinaria_GALTEDOR.pdf")
     End Sub
 
-    Private Sub ButtonAuxiliares_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAuxiliares.Click
+    Private Sub ButtonDescompuestos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDescompuestos.Click
         Process.Start(Application.StartupPath + "\recursos\INDICE_Descompuestos_GALTEDOR.pdf")
     End Sub
 
-    Private Sub ButtonDescompuestos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDescompuestos.Click
+    Private Sub ButtonUnitarios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUnitarios.Click
         Process.Start(Application.StartupPath + "\recursos\INDICE_unitarios-V.pdf")
     End Sub
 
